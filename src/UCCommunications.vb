@@ -1,0 +1,19 @@
+Public Class UCCommunications
+    Dim myParent As FrmDash
+
+    ''' <summary>
+    ''' Must run before Read or Write is clicked; until then myParent is Nothing.
+    ''' </summary>
+    Public Sub loadUC(ByRef myDash As FrmDash)
+        myParent = myDash
+    End Sub
+
+    Private Sub CmdRead_Click(sender As Object, e As EventArgs) Handles CmdRead.Click
+        myParent.CmdRead_Click(sender, e)
+    End Sub
+
+    Private Sub CmdWrite_Click(sender As Object, e As EventArgs) Handles CmdWrite.Click
+        myParent.CmdWrite_Click(sender, e)
+    End Sub
+
+End Class
