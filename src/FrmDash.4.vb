@@ -267,7 +267,7 @@ Partial Public Class FrmDash
             ' Packets are sent one after another on this thread.
             For i = 0 To packetCount - 1
                 If Not isNetwork Then
-                    serUtil.WriteToPort(packetList(i), i = CType(packetList.Count, Integer), "")
+                    serUtil.WriteToPort(packetList(i), i = CType(packetList.Count - 1, Integer), "")
                 Else
                     ' The flag is True only for the last packet in the list.
                     netUtil.WriteToPort(packetList(i), i = CType(packetList.Count - 1, Integer), "")

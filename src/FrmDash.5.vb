@@ -109,22 +109,21 @@ Partial Public Class FrmDash
                         ElseIf (split.Length = 3) Then
                             Select Case split(0)
                                 Case "TimeFormat"
-                                    Dim hr As Integer = updateItem(split(1), split(2), additems, c)
+                                    Dim hr As Integer = Val(updateItem(split(1), split(2), additems, c))
                                     ' The minute is read from the point one number below the hour
                                     ' point. "TimeFormat,10,5" reads hour 10,5 and minute 10,4.
-                                    ' Both must hold numbers, because an empty result cannot
-                                    ' convert to Integer.
-                                    Dim minu As Integer = updateItem(split(1), CStr(CDbl(split(2)) - 1), additems, c)
+                                    ' A point not read yet counts as 0.
+                                    Dim minu As Integer = Val(updateItem(split(1), CStr(CDbl(split(2)) - 1), additems, c))
                                     c.text = getTime(minu, hr)
                                 Case "DateFormat"
-                                    Dim ctrlIndex As Integer = updateItem(split(1), split(2), additems, c)
+                                    Dim ctrlIndex As Integer = Val(updateItem(split(1), split(2), additems, c))
                                     c.text = getDate(ctrlIndex)
                             End Select
                         ElseIf (split.Length = 5) Then
                             Select Case split(0)
                                 Case "OP"
-                                    Dim op As Integer = updateItem(split(1), split(2), additems, c)
-                                    Dim se As Integer = updateItem(split(3), split(4), additems, c)
+                                    Dim op As Integer = Val(updateItem(split(1), split(2), additems, c))
+                                    Dim se As Integer = Val(updateItem(split(3), split(4), additems, c))
                                     c.Text = getOPS(op, se)
                             End Select
                         ElseIf (split.Length = 7) Then

@@ -87,4 +87,12 @@ Partial Public Class UCFwdReverseDemand
     ''' </summary>
     Private myParent As FrmDash
 
+    Public Sub loadUC(ByRef myDash As FrmDash)
+        myParent = myDash
+    End Sub
+
+    Private Sub CmdRead_Click(sender As Object, e As EventArgs) Handles CmdRead.Click
+        myParent.CmdRead_Click(sender, e)
+    End Sub
+
 End Class

@@ -1,0 +1,135 @@
+Imports System.Diagnostics
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' One test's world: the device stand-in on a free loopback port and the main window shown (so
+''' Load runs), with the window's messages pumped while a test waits. Message boxes the program
+''' shows are closed from a timer tick (the modal loop still runs timers) and their texts kept.
+''' </summary>
+Public Class Harness
+    Implements IDisposable
+
+    Public Dash As FrmDash
+    Public Device As Process
+    Public Port As Integer
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Statuses As New List(Of String)
+    ''' <summary>
+    ''' Runs once on the next modal dialog that is not a message box (About).
+    ''' </summary>
+    Public OnDialog As Action(Of Form)
+    Private WithEvents boxTimer As New System.Windows.Forms.Timer With {.Interval = 100}
+
+    Public Sub New(Optional deviceValues As String = Nothing)
+        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+        Port = FreePort()
+        Device = StartDevice(Port, deviceValues)
+        boxTimer.Start()
+        Dash = New FrmDash()
+        AddHandler Dash.LblStatus.TextChanged, Sub() Statuses.Add(Dash.LblStatus.Text)
+        Dash.Show()
+        Pump(100)
+    End Sub
+
+    Public Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim p As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return p
+    End Function
+
+    Public Shared Function StartDevice(port As Integer, values As String) As Process
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Device.exe")
+        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & port & If(values Is Nothing, "", " """ & values & """"))
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        Dim p As Process = Process.Start(info)
+        p.StandardOutput.ReadLine()
+        Return p
+    End Function
+
+    Public Shared Sub Pump(ms As Integer)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Shared Function WaitFor(condition As Func(Of Boolean), Optional timeoutMs As Integer = 15000) As Boolean
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < timeoutMs
+            Application.DoEvents()
+            If condition() Then Return True
+            Thread.Sleep(10)
+        End While
+        Return condition()
+    End Function
+
+    ''' <summary>
+    ''' Waits until the status has shown text since the last mark.
+    ''' </summary>
+    Public Function WaitStatus(text As String, Optional timeoutMs As Integer = 15000) As Boolean
+        Return WaitFor(Function() Statuses.Contains(text), timeoutMs)
+    End Function
+
+    ''' <summary>
+    ''' Connection Type > Network, the device's port, Connect.
+    ''' </summary>
+    Public Sub ConnectNetwork()
+        Dash.NetworkToolStripMenuItem.PerformClick()
+        Dash.txtIPAddress.Text = "127.0.0.1"
+        Dash.txtPort.Text = CStr(Port)
+        Dash.CmdConnect.PerformClick()
+        Assert.Equal("Connected", Dash.LblStatus.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Selects the tab that holds the button (a hidden button does not click), clicks it, and
+    ''' waits for the status to pass through "Finished".
+    ''' </summary>
+    Public Sub Click(button As Control, Optional waitFinished As Boolean = True)
+        Dim page As Control = button
+        While page IsNot Nothing AndAlso Not TypeOf page Is DevExpress.XtraTab.XtraTabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then Dash.TCMain.SelectedTabPage = CType(page, DevExpress.XtraTab.XtraTabPage)
+        Pump(20)
+        Statuses.Clear()
+        CType(button, Button).PerformClick()
+        If waitFinished Then Assert.True(WaitStatus("Finished"), "no Finished after " & button.Name & ": " & String.Join(" | ", Statuses))
+    End Sub
+
+    ''' <summary>
+    ''' Calls a Private member of the form, for code that runs after a file or folder dialog.
+    ''' </summary>
+    Public Function CallPrivate(name As String, ParamArray args As Object()) As Object
+        Return GetType(FrmDash).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Dash, args)
+    End Function
+
+    Private Sub boxTimer_Tick(sender As Object, e As EventArgs) Handles boxTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" Then
+                Dim textField As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(CStr(textField.GetValue(f)))
+                f.Close()
+            ElseIf f.Modal AndAlso OnDialog IsNot Nothing Then
+                Dim act As Action(Of Form) = OnDialog
+                OnDialog = Nothing
+                act(f)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Dash.IsDisposed Then Dash.Close()
+        Dash.Dispose()
+        boxTimer.Dispose()
+        If Not Device.HasExited Then Device.Kill()
+        Device.WaitForExit()
+    End Sub
+End Class
