@@ -34,13 +34,11 @@ Module DeviceMain
     Const DT_READ_LOG As Byte = &H16
     Const DT_METERING As Byte = &H20
     Const MAX_POINTS As Integer = 60
-    Const TAP_LIMIT As Integer = 16
 
     ' Causes are indexes into the program's list of event causes.
     Const CAUSE_RAISE As UShort = 3, CAUSE_LOWER As UShort = 4, CAUSE_REG_CONFIG As UShort = 17
     Const CAUSE_SYS_CONFIG As UShort = 18, CAUSE_DMD_CONFIG As UShort = 19, CAUSE_PASSWORD As UShort = 21
-    Const CAUSE_COMM_CFG As UShort = 23, CAUSE_AUTO_INHIB As UShort = 27, CAUSE_RAISE_LIMIT As UShort = 37
-    Const CAUSE_LOWER_LIMIT As UShort = 38, CAUSE_REMOTE_LOCAL As UShort = 40
+    Const CAUSE_COMM_CFG As UShort = 23, CAUSE_AUTO_INHIB As UShort = 27, CAUSE_REMOTE_LOCAL As UShort = 40
 
     ReadOnly EventFields As Integer()() = {P(1, 2), P(1, 1), P(1, 11), P(1, 10), P(1, 9), P(1, 8), P(9, 1), P(1, 4)}
     ReadOnly IntervalFields As Integer()() = {
@@ -156,11 +154,8 @@ Module DeviceMain
                     For i As Integer = 0 To body.Length - 2 Step 2
                         asked.Add(P(body(i), body(i + 1)))
                     Next
-                    If dataType = DT_TAP_OPER Then
-                        For Each a As Integer() In asked
-                            TapCommand(a(0), a(1))
-                        Next
-                    End If
+                    ' A command is a read of its one point alone; a refresh of the whole menu only reads.
+                    If dataType = DT_TAP_OPER AndAlso asked.Count = 1 Then TapCommand(asked(0)(0), asked(0)(1))
                     If dataType = DT_METERING Then StampInterval()
                     Dim pts As List(Of UShort()) = asked.Select(Function(a) Rec(a(0), a(1), GetValue(a(0), a(1)))).ToList()
                     Dim start As Integer = 0
@@ -190,25 +185,17 @@ Module DeviceMain
         End Select
     End Function
 
-    ' Read of one point with data type TAP_OPER_COMMAND. The tap stays within -16..+16; each
-    ' step counts one operation (9,4/9,3) and widens the tap max/min (8,170/8,167) when passed.
+    ' Read of one point with data type TAP_OPER_COMMAND. A step past the tap max/min (8,170/8,167)
+    ' widens them, as drag hands do.
     Sub TapCommand(index As Integer, number As Integer)
         If index <> 1 Then Return
         Select Case number
             Case 57, 58
                 Dim stepBy As Integer = If(number = 57, 1, -1)
-                Dim tap As Integer = Signed(GetValue(9, 1))
-                If Math.Abs(tap + stepBy) > TAP_LIMIT Then
-                    StampEvent(If(number = 57, CAUSE_RAISE_LIMIT, CAUSE_LOWER_LIMIT))
-                    Return
-                End If
-                tap += stepBy
+                Dim tap As Integer = Signed(GetValue(9, 1)) + stepBy
                 SetValue(9, 1, Word(tap))
                 If tap > Signed(GetValue(8, 170)) Then SetValue(8, 170, Word(tap))
                 If tap < Signed(GetValue(8, 167)) Then SetValue(8, 167, Word(tap))
-                Dim ops As Long = GetValue(9, 4) * 65536L + GetValue(9, 3) + 1
-                SetValue(9, 4, CUShort((ops >> 16) And &HFFFF))
-                SetValue(9, 3, CUShort(ops And &HFFFF))
                 StampEvent(If(number = 57, CAUSE_RAISE, CAUSE_LOWER))
             Case 60 ' drag-hand reset
                 SetValue(8, 167, GetValue(9, 1))

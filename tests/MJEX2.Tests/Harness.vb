@@ -23,10 +23,20 @@ Public Class Harness
     Public OnDialog As Action(Of Form)
     Private WithEvents boxTimer As New System.Windows.Forms.Timer With {.Interval = 100}
 
-    Public Sub New(Optional deviceValues As String = Nothing)
+    Private socat As Process
+
+    ''' <summary>
+    ''' deviceValues: points the device starts with, "index,number=value" each. serialPort: a
+    ''' /dev/ttyS... name that socat links to the device before the window lists the ports.
+    ''' </summary>
+    Public Sub New(Optional deviceValues As String() = Nothing, Optional serialPort As String = Nothing)
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
         Port = FreePort()
-        Device = StartDevice(Port, deviceValues)
+        Device = StartDevice(Port, If(deviceValues Is Nothing, Nothing, ValuesFile(deviceValues)))
+        If serialPort IsNot Nothing Then
+            socat = Process.Start("socat", "pty,link=" & serialPort & ",raw,echo=0 tcp:127.0.0.1:" & Port)
+            Assert.True(WaitFor(Function() File.Exists(serialPort), 5000), "no " & serialPort)
+        End If
         boxTimer.Start()
         Dash = New FrmDash()
         AddHandler Dash.LblStatus.TextChanged, Sub() Statuses.Add(Dash.LblStatus.Text)
@@ -40,6 +50,25 @@ Public Class Harness
         Dim p As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
         l.Stop()
         Return p
+    End Function
+
+    ''' <summary>
+    ''' A file in Master.csv's format whose current values set the given points.
+    ''' </summary>
+    Public Shared Function ValuesFile(points As String()) As String
+        Dim name As String = Path.GetTempFileName()
+        File.WriteAllLines(name, {"menu type,Point index,number,expected values,current values,scale factor,stringlookup"}.Concat(
+            points.Select(Function(p) "0," & p.Split("="c)(0) & ",0," & p.Split("="c)(1) & ",1,")))
+        Return name
+    End Function
+
+    Public Shared Function FindTagged(parent As Control, tag As String) As Control
+        For Each c As Control In parent.Controls
+            If CStr(c.Tag) = tag Then Return c
+            Dim found As Control = FindTagged(c, tag)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
     End Function
 
     Public Shared Function StartDevice(port As Integer, values As String) As Process
@@ -129,7 +158,9 @@ Public Class Harness
         If Not Dash.IsDisposed Then Dash.Close()
         Dash.Dispose()
         boxTimer.Dispose()
-        If Not Device.HasExited Then Device.Kill()
-        Device.WaitForExit()
+        For Each p As Process In {socat, Device}
+            If p IsNot Nothing AndAlso Not p.HasExited Then p.Kill()
+            If p IsNot Nothing Then p.WaitForExit()
+        Next
     End Sub
 End Class

@@ -10,18 +10,9 @@ Public Class StartTests
             Assert.True(h.Dash.masterItems.Count > 0)
             ' Every combo box that shows a device point holds its lookup list from Master.csv.
             Dim lookup As CSV_Data_Item = h.Dash.masterItems.First(Function(i) i.expect_Values <> "0")
-            Dim combo As DevExpress.XtraEditors.ComboBoxEdit = FindTagged(h.Dash, lookup.point_index & "," & lookup.point_number)
+            Dim combo As DevExpress.XtraEditors.ComboBoxEdit = Harness.FindTagged(h.Dash, lookup.point_index & "," & lookup.point_number)
             Assert.Equal(lookup.stringLookup.Split(","c), Enumerable.Range(0, combo.Properties.Items.Count).Select(Function(i) CStr(combo.Properties.Items(i))).ToArray())
             Assert.Empty(h.Messages)
         End Using
     End Sub
-
-    Public Shared Function FindTagged(parent As Control, tag As String) As Control
-        For Each c As Control In parent.Controls
-            If CStr(c.Tag) = tag Then Return c
-            Dim found As Control = FindTagged(c, tag)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
 End Class
