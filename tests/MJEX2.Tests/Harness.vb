@@ -21,6 +21,7 @@ Public Class Harness
     ''' Runs once on the next modal dialog that is not a message box (About).
     ''' </summary>
     Public OnDialog As Action(Of Form)
+    Private ReadOnly closedBoxes As New HashSet(Of Form)
     Private WithEvents boxTimer As New System.Windows.Forms.Timer With {.Interval = 100}
 
     Private socat As Process
@@ -142,10 +143,11 @@ Public Class Harness
 
     Private Sub boxTimer_Tick(sender As Object, e As EventArgs) Handles boxTimer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" Then
+            If f.GetType().Name = "MessageBoxForm" AndAlso closedBoxes.Add(f) Then
                 Dim textField As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(CStr(textField.GetValue(f)))
-                f.Close()
+                ' A box shown from a worker thread is closed on its own thread.
+                If f.InvokeRequired Then f.BeginInvoke(New Action(AddressOf f.Close)) Else f.Close()
             ElseIf f.Modal AndAlso OnDialog IsNot Nothing Then
                 Dim act As Action(Of Form) = OnDialog
                 OnDialog = Nothing
