@@ -32,8 +32,8 @@ Partial Public Class FrmDash
 
     ''' <summary>
     ''' Returns piece number location of displayValue split on splitter, with the same matching
-    ''' rule. Returns 0 when nothing matches or splitter is absent. A location past the last piece
-    ''' throws.
+    ''' rule. Returns 0 when nothing matches or splitter is absent; an empty piece (a point not read
+    ''' yet) counts as 0. A location past the last piece throws.
     ''' </summary>
     Private Function GetByteByLocation(ByVal index As String, ByVal number As String, ByVal menu_type As String, ByVal displayValue As String, ByVal location As Integer, ByVal splitter As String) As UInt16
 
@@ -41,7 +41,7 @@ Partial Public Class FrmDash
         For Each mast As CSV_Data_Item In masterItems
             If mast.point_index = index And mast.point_number = number And mast.menu_type = menu_type Then
                 If displayValue.Contains(splitter) Then
-                    Return displayValue.Split(splitter)(location)
+                    Return Val(displayValue.Split(splitter)(location))
                 Else
                     Return 0
                 End If

@@ -110,10 +110,10 @@ Public Class Harness
     ''' <summary>
     ''' Connection Type > Network, the device's port, Connect.
     ''' </summary>
-    Public Sub ConnectNetwork()
+    Public Sub ConnectNetwork(Optional toPort As Integer = 0)
         Dash.NetworkToolStripMenuItem.PerformClick()
         Dash.txtIPAddress.Text = "127.0.0.1"
-        Dash.txtPort.Text = CStr(Port)
+        Dash.txtPort.Text = CStr(If(toPort = 0, Port, toPort))
         Dash.CmdConnect.PerformClick()
         Assert.Equal("Connected", Dash.LblStatus.Text)
     End Sub
@@ -132,6 +132,15 @@ Public Class Harness
         Statuses.Clear()
         CType(button, Button).PerformClick()
         If waitFinished Then Assert.True(WaitStatus("Finished"), "no Finished after " & button.Name & ": " & String.Join(" | ", Statuses))
+    End Sub
+
+    ''' <summary>
+    ''' Answers an open or save file dialog: types the file name and presses its Save or Open button.
+    ''' </summary>
+    Public Shared Sub AnswerFileDialog(dialog As Form, fileName As String)
+        Dim controls As List(Of Control) = dialog.Controls.Cast(Of Control)().ToList()
+        controls.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = fileName
+        CType(controls.First(Function(c) TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open")), Button).PerformClick()
     End Sub
 
     ''' <summary>
