@@ -20,6 +20,23 @@ Public Class LinkTests
     End Sub
 
     <Fact>
+    Public Sub AValueWrittenReadsBackAfterTheProgramRestarts()
+        Using h As New Harness()
+            h.ConnectNetwork()
+            h.Click(h.Dash.UCConfig.CmdRead)
+            Harness.FindTagged(h.Dash.UCConfig, "10,5").Text = "2700"
+            h.Click(h.Dash.UCConfig.CmdWrite)
+            h.Dash.Close()
+            h.Dash = New FrmDash()
+            h.Dash.Show()
+            h.ConnectNetwork()
+            Assert.Equal("1500", Harness.FindTagged(h.Dash.UCConfig, "10,5").Text)
+            h.Click(h.Dash.UCConfig.CmdRead, False)
+            Assert.True(Harness.WaitFor(Function() Harness.FindTagged(h.Dash.UCConfig, "10,5").Text = "2700"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NetworkConnectFailsWhereNothingListensAndOnABadAddress()
         Using h As New Harness()
             h.Dash.NetworkToolStripMenuItem.PerformClick()
