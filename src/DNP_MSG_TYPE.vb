@@ -30,7 +30,8 @@ Public Class DNP_MSG_TYPE
     ''' number}" tag. "500" writes only the clock points of Advanced Config; "600" asks for the logs.
     ''' </summary>
     Public Shared Function createOutgoingPacket(menuType As String, dash As FrmDash, cmd As COMMANDTYPE) As Byte()
-        Dim menu As String = menuType.Replace("{", "").Replace("}", "").Split(","c)(0)
+        ' "{menu,index,number}" names one point of a menu; a plain tag is the menu alone.
+        Dim parts As String() = menuType.Replace("{", "").Replace("}", "").Split(","c)
         Dim body As New List(Of Byte)
         If cmd = COMMANDTYPE.WRITE Then
             Dim points As New List(Of DNP_Data_Struct)
@@ -41,7 +42,6 @@ Public Class DNP_MSG_TYPE
                 End If
             Next
         ElseIf menuType.Contains("{") Then
-            Dim parts As String() = menuType.Replace("{", "").Replace("}", "").Split(","c)
             body.AddRange({CByte(parts(1)), CByte(parts(2))})
         ElseIf menuType <> "600" Then
             For Each item As CSV_Data_Item In dash.masterItems
@@ -51,7 +51,7 @@ Public Class DNP_MSG_TYPE
             Next
         End If
 
-        Dim packet As New List(Of Byte) From {CByte(body.Count + 4), cmd, dataTypeOf(menu)}
+        Dim packet As New List(Of Byte) From {CByte(body.Count + 4), cmd, dataTypeOf(parts(0))}
         packet.AddRange(body)
         Dim sum As Integer = packet.Sum(Function(b) CInt(b))
         packet.Add(CByte((256 - sum Mod 256) Mod 256))
