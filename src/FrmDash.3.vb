@@ -125,11 +125,17 @@ Partial Public Class FrmDash
                 Dim ipAddress As System.Net.IPAddress = System.Net.IPAddress.Parse(txtIPAddress.Text)
             Catch ex As Exception
                 MessageBox.Show("Invalid IPAddress.")
+                If Not netUtil.Connected Then Exit Sub
             End Try
             If Not netUtil.Connected Then
+                ' txtPort must hold an integer; anything else is reported and no connection is tried.
+                Dim port As Integer
+                If Not Integer.TryParse(txtPort.Text, port) Then
+                    MessageBox.Show("Invalid port.")
+                    Exit Sub
+                End If
                 SetStatus("Connecting")
-                ' txtPort must hold an integer, because Integer.Parse throws on anything else.
-                If netUtil.connectPort(txtIPAddress.Text, Integer.Parse(txtPort.Text)) Then
+                If netUtil.connectPort(txtIPAddress.Text, port) Then
                     CmdConnect.Text = "Disconnect"
                     SetStatus("Connected")
                     enableButtons()
@@ -461,10 +467,10 @@ Partial Public Class FrmDash
         Return resultStr
     End Function
     Private Function TAPUnsignedToSigned(ByVal inputStr As String) As String
-        'numbers from 32767 up get converted to signed integers by subtracting 65536
+        'numbers above 32767 get converted to signed integers by subtracting 65536
         Dim num As Integer = CInt(inputStr)
         ' Example: 65535 gives -1 and 65520 gives -16.
-        If num >= &H7FFF Then
+        If num > &H7FFF Then
             Return CStr(num - &H10000)
         End If
 
