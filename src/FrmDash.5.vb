@@ -295,11 +295,9 @@ Partial Public Class FrmDash
                                                             End If
                                                         End If
                                                     Else
-                                                        Dim x As UShort = CUShort(TAPSignedtoUnsigned(ctrlValue))
+                                                        Dim x As UShort = CUShort(TAPSignedtoUnsigned(CInt(CDbl(ctrlValue) * scale_Factor)))
                                                         If x <= 65535 Then
-                                                            If (x * scale_Factor) < 65535 Then
-                                                                value = (x * scale_Factor)
-                                                            End If
+                                                            value = x
                                                         End If
                                                     End If
                                                 End If
