@@ -51,6 +51,7 @@ Class ReadNetworkData
                                 ' length.
                                 If response < 3 Then
                                     'this byte should not be less than three. if it is, then wait for second byte to arise.
+                                    numBytesRead = 0
                                     Continue While
                                 End If
 
