@@ -69,6 +69,7 @@ Public Class ReadSerialData
                                     ' new length.
                                     If response < 3 Then
                                         'this byte should not be less than three. if it is, then wait for second byte to arise.
+                                        numBytesRead = 0
                                         Continue While
                                     End If
                                     newByte = False 'this is not a new byte, we now know the length of the message.
@@ -246,11 +247,11 @@ Public Class SerialCommUtil
                 myDash.BeginInvoke(myDash.updateStatusChanger, "Port open")
                 wait_for_response = 1
                 ' The reader holds its own copy of this flag, so it must be set on rd as well.
+                rd.isWriting = True
                 rd.portConnected = True
                 ' Keeps the reader from consuming input for three seconds after the port opens.
-                readThread.Suspend()
                 Thread.Sleep(3000)
-                readThread.Resume()
+                rd.isWriting = False
             Else
                 portConnected = False
             End If
@@ -306,15 +307,16 @@ Public Class SerialCommUtil
         End If
 
         ' The reader is paused for two seconds after every write, and the caller is blocked for
-        ' that long.
-        readThread.Suspend()
+        ' that long. writeData may already hold the reader paused for all its packets.
+        Dim wasWriting As Boolean = rd.isWriting
+        rd.isWriting = True
         Thread.Sleep(2000)
-        readThread.Resume()
+        rd.isWriting = wasWriting
 
         myDash.BeginInvoke(myDash.updateStatusChanger, displayMessage)
     End Sub
 
-    <DllImport("SerialportDLL.dll", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.Cdecl)>
+    <DllImport("SerialportDLL.dll", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.Cdecl, SetLastError:=True)>
     Public Shared Function init_serialport(port As String) As Integer
     End Function
     <DllImport("SerialportDLL.dll", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.Cdecl)>
