@@ -9,6 +9,7 @@ Public Class UCCommonControls
         myParent = myDash
     End Sub
     Friend WithEvents refreshTimer As Timer
+    Private tickBusy As Integer
 
     Private Sub ChkAutoRefresh_CheckedChanged(sender As Object, e As EventArgs) Handles ChkAutoRefresh.CheckedChanged
         If ChkAutoRefresh.Checked = True Then
@@ -51,11 +52,16 @@ Public Class UCCommonControls
     ''' tick busy over 2 seconds.
     ''' </summary>
     Private Sub blah() Handles refreshTimer.Elapsed
-        myParent.writeRead(8)
-        System.Threading.Thread.Sleep(1000)
-        myParent.writeRead(9)
-        System.Threading.Thread.Sleep(1000)
-        myParent.writeRead(10)
+        If System.Threading.Interlocked.CompareExchange(tickBusy, 1, 0) <> 0 Then Return
+        Try
+            myParent.writeRead(8)
+            System.Threading.Thread.Sleep(1000)
+            myParent.writeRead(9)
+            System.Threading.Thread.Sleep(1000)
+            myParent.writeRead(10)
+        Finally
+            System.Threading.Interlocked.Exchange(tickBusy, 0)
+        End Try
 
     End Sub
 
