@@ -263,9 +263,9 @@ Module DeviceMain
         Values(index * 256 + number) = value
     End Sub
 
-    ' Tap positions are signed 16-bit words read the program's way: 32767 and up are negative.
+    ' Tap positions are signed 16-bit words read the program's way: above 32767 they are negative.
     Function Signed(v As UShort) As Integer
-        Return If(v >= &H7FFF, CInt(v) - &H10000, CInt(v))
+        Return If(v > &H7FFF, CInt(v) - &H10000, CInt(v))
     End Function
 
     Function Word(v As Integer) As UShort
