@@ -37,7 +37,7 @@ Public Class LinkTests
     End Sub
 
     <Fact>
-    Public Sub NetworkConnectFailsWhereNothingListensAndOnABadAddress()
+    Public Sub NetworkConnectFailsWhereNothingListensAndOnABadAddressOrPort()
         Using h As New Harness()
             h.Dash.NetworkToolStripMenuItem.PerformClick()
             h.Dash.txtIPAddress.Text = "127.0.0.1"
@@ -51,6 +51,11 @@ Public Class LinkTests
             h.Dash.CmdConnect.PerformClick()
             Assert.Contains("Invalid IPAddress.", h.Messages)
             Assert.Equal("Connection failed", h.Dash.LblStatus.Text)
+
+            h.Dash.txtIPAddress.Text = "127.0.0.1"
+            h.Dash.txtPort.Text = "x"
+            h.Dash.CmdConnect.PerformClick()
+            Assert.Contains("Invalid port.", h.Messages)
         End Using
     End Sub
 

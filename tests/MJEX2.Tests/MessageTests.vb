@@ -27,6 +27,11 @@ Public Class MessageTests
             Assert.Equal(MJEDATATYPE.CONFIG_SETTING, parsed.DNP_DATA_TYPE)
             Assert.Equal(expected, DNP_MSG_TYPE.DataPointsFromDataBytes(parsed.data))
             Assert.Contains(New DNP_Data_Struct(10, 5, 2400), expected)
+            ' A negative value of a scaled point is sent as the 16-bit word of value times scale.
+            h.Dash.UcReg.TEFwdCompR.Text = "-2.5"
+            Dim regulator As New List(Of DNP_Data_Struct)
+            h.Dash.loadValuesfromControls(h.Dash.UcReg, regulator, "3", False)
+            Assert.Contains(New DNP_Data_Struct(2, 22, 65511), regulator)
         End Using
     End Sub
 
@@ -57,6 +62,8 @@ Public Class MessageTests
             h.Dash.readData(Reply(MJEDATATYPE.METERING_DATA_NOTIFY, 1, 2, 1205, 9, 1, 65535))
             Assert.Equal("120.5", h.Dash.UcMeterMain.txtVld.Text)
             Assert.Equal("-1", h.Dash.UcCountersMain.TETapPosition.Text)
+            h.Dash.readData(Reply(MJEDATATYPE.METERING_DATA_NOTIFY, 9, 1, 32767))
+            Assert.Equal("32767", h.Dash.UcCountersMain.TETapPosition.Text)
         End Using
     End Sub
 
