@@ -51,7 +51,7 @@ Public Class UCCommonControls
     ''' Runs on a thread-pool thread, since SynchronizingObject is unset; the two sleeps keep each
     ''' tick busy over 2 seconds.
     ''' </summary>
-    Private Sub blah() Handles refreshTimer.Elapsed
+    Private Sub refreshTimer_Elapsed() Handles refreshTimer.Elapsed
         If System.Threading.Interlocked.CompareExchange(tickBusy, 1, 0) <> 0 Then Return
         Try
             myParent.writeRead(8)
