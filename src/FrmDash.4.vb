@@ -267,10 +267,10 @@ Partial Public Class FrmDash
             ' Packets are sent one after another on this thread.
             For i = 0 To packetCount - 1
                 If Not isNetwork Then
-                    serUtil.WriteToPort(packetList(i), i = CType(packetList.Count - 1, Integer), "")
+                    serUtil.WriteToPort(packetList(i), i = packetList.Count - 1, "")
                 Else
                     ' The flag is True only for the last packet in the list.
-                    netUtil.WriteToPort(packetList(i), i = CType(packetList.Count - 1, Integer), "")
+                    netUtil.WriteToPort(packetList(i), i = packetList.Count - 1, "")
                 End If
 
             Next
