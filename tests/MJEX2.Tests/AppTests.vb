@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 9 to 11: auto refresh, saving and selecting the config file, About, and Exit.
+''' Auto refresh, saving and selecting the config file, About, and Exit.
 ''' </summary>
 Public Class AppTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 4 to 6: Write and Read of each settings group, Read all / Write all, and the read-only
+''' Write and Read of each settings group, Read all / Write all, and the read-only
 ''' groups, against the device stand-in.
 ''' </summary>
 Public Class GroupTests

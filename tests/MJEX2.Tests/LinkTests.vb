@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 2 and 3: connect, read and disconnect over the network and over the serial link.
+''' Connect, read and disconnect over the network and over the serial link.
 ''' </summary>
 Public Class LinkTests
 

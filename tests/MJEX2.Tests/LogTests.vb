@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports System.Threading
 
 ''' <summary>
-''' Job 8: log download to a CSV file, clearing the logs, and the download time-out. The folder
+''' Log download to a CSV file, clearing the logs, and the download time-out. The folder
 ''' dialog of Download is left out: the tests set the folder and run what the button runs after it.
 ''' </summary>
 Public Class LogTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 7: the pseudo-manual tap commands, seen on the Counters panel.
+''' The pseudo-manual tap commands, seen on the Counters panel.
 ''' </summary>
 Public Class PseudoManualTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 1: the main window starts with its tabs, panels and Master.csv's lookups.
+''' The main window starts with its tabs, panels and Master.csv's lookups.
 ''' </summary>
 Public Class StartTests
 
