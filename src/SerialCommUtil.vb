@@ -287,12 +287,12 @@ Public Class SerialCommUtil
         ' dropped.
         rd.waitingOnReply = waitingOnReply
 
-        ' Up to five attempts, i from 4 down to 0, 100 ms apart. Only an exception from senddata
-        ' causes a retry, and i below zero means all five threw.
+        ' Up to five attempts, i from 4 down to 0, 100 ms apart. An exception from senddata, or
+        ' fewer bytes sent than asked, causes a retry, and i below zero means all five failed.
         Dim i As Integer = 4
         While i >= 0
             Try
-                senddata(Buff, Buff.Length)
+                If senddata(Buff, Buff.Length) < Buff.Length Then Throw New IOException("Error sending data")
             Catch ex As Exception
                 myDash.BeginInvoke(myDash.updateStatusChanger, "Attempting to send data again.")
                 Thread.Sleep(100)

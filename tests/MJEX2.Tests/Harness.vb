@@ -24,7 +24,7 @@ Public Class Harness
     Private ReadOnly closedBoxes As New HashSet(Of Form)
     Private WithEvents boxTimer As New System.Windows.Forms.Timer With {.Interval = 100}
 
-    Private socat As Process
+    Public socat As Process
 
     ''' <summary>
     ''' deviceValues: points the device starts with, "index,number=value" each. serialPort: a

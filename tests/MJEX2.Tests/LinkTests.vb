@@ -71,6 +71,12 @@ Public Class LinkTests
             h.Click(h.Dash.UCConfig.CmdRead)
             Assert.Equal("3300", Harness.FindTagged(h.Dash.UCConfig, "10,5").Text)
             h.Click(h.Dash.UCConfig.CmdWrite)
+            ' The line goes away: the driver sends nothing, and that must be reported.
+            h.socat.Kill()
+            h.socat.WaitForExit()
+            h.Click(h.Dash.UCConfig.CmdRead, False)
+            Assert.True(h.WaitStatus("sending read command", 30000))
+            Assert.Contains("Error sending data", h.Messages)
             h.Dash.CmdConnect.PerformClick()
             Assert.Equal("Disconnected", h.Dash.LblStatus.Text)
         End Using
